@@ -1,0 +1,12 @@
+#!/usr/bin/env bash
+# Builds and starts the program under Mono, on a display of Xvfb's when none is set.
+set -eu
+cd "$(dirname "$0")"
+dotnet build src/SerialPortInterface.vbproj -nologo -v quiet
+export MONO_IOMAP=all
+# Mono's registry lacks HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run, which
+# every Windows host has and Window > Self Run writes to: make it as Windows has it.
+mkdir -p /etc/mono/registry/LocalMachine/software/microsoft/windows/currentversion/run
+run=(mono src/bin/Debug/net48/SerialPortInterface.exe)
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1280x1024x24" "${run[@]}"); fi
+exec "${run[@]}"

@@ -1,0 +1,18 @@
+#!/usr/bin/env bash
+# Builds the program, its stand-ins and the tests, then runs every test under Mono, on an X
+# display of Xvfb's when none is set.
+set -eu
+cd "$(dirname "$0")/.."
+dotnet build tests/SerialPortInterface.Tests/SerialPortInterface.Tests.vbproj -nologo -v quiet
+out=tests/SerialPortInterface.Tests/bin/Debug/net48
+export MONO_IOMAP=all
+run=(mono "$out/xunit.console.exe" "$out/SerialPortInterface.Tests.dll" -parallel none)
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1280x1024x24" "${run[@]}"); fi
+set +e
+"${run[@]}" | tee /tmp/xunit-output.$$
+status=${PIPESTATUS[0]}
+set -e
+# The plain closing line, from xunit's summary.
+awk '/Total: [0-9]+, Errors/ { gsub(/,/, ""); t=$3; e=$5; f=$7; s=$9; print (t-e-f-s) " passed, " (e+f) " failed, " s " skipped" }' /tmp/xunit-output.$$
+rm -f /tmp/xunit-output.$$
+exit "$status"
