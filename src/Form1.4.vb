@@ -13,6 +13,69 @@ Partial Public Class Form1
     '#########
     '###
 
+    ''' <summary>
+    ''' Attaches the device 2 to 9 handlers that have no Handles clause, and sets the state that
+    ''' the window shows at start: every unit box shows "cm" and "10 Picture of Tank" is checked.
+    ''' </summary>
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        AddHandler RB_cube2.CheckedChanged, AddressOf RB_cube2_CheckedChanged
+        AddHandler RB_cylinder2.CheckedChanged, AddressOf RB_cylinder2_CheckedChanged
+        AddHandler ChB_volume2.CheckedChanged, AddressOf ChB_volume2_CheckedChanged
+        AddHandler RES2.SelectedIndexChanged, AddressOf RES2_SelectedIndexChanged
+        AddHandler RES2.Validating, AddressOf Res2_Validating
+        AddHandler SLAVE_ADDR2.Validating, AddressOf SLAVE_ADDR2_Validating
+        AddHandler RB_cube3.CheckedChanged, AddressOf RB_cube3_CheckedChanged
+        AddHandler RB_cylinder3.CheckedChanged, AddressOf RB_cylinder3_CheckedChanged
+        AddHandler ChB_volume3.CheckedChanged, AddressOf ChB_volume3_CheckedChanged
+        AddHandler RES3.SelectedIndexChanged, AddressOf RES3_SelectedIndexChanged
+        AddHandler RES3.Validating, AddressOf Res3_Validating
+        AddHandler SLAVE_ADDR3.Validating, AddressOf SLAVE_ADDR3_Validating
+        AddHandler RB_cube4.CheckedChanged, AddressOf RB_cube4_CheckedChanged
+        AddHandler RB_cylinder4.CheckedChanged, AddressOf RB_cylinder4_CheckedChanged
+        AddHandler ChB_volume4.CheckedChanged, AddressOf ChB_volume4_CheckedChanged
+        AddHandler RES4.SelectedIndexChanged, AddressOf RES4_SelectedIndexChanged
+        AddHandler RES4.Validating, AddressOf Res4_Validating
+        AddHandler SLAVE_ADDR4.Validating, AddressOf SLAVE_ADDR4_Validating
+        AddHandler RB_cube5.CheckedChanged, AddressOf RB_cube5_CheckedChanged
+        AddHandler RB_cylinder5.CheckedChanged, AddressOf RB_cylinder5_CheckedChanged
+        AddHandler ChB_volume5.CheckedChanged, AddressOf ChB_volume5_CheckedChanged
+        AddHandler RES5.SelectedIndexChanged, AddressOf RES5_SelectedIndexChanged
+        AddHandler RES5.Validating, AddressOf Res5_Validating
+        AddHandler SLAVE_ADDR5.Validating, AddressOf SLAVE_ADDR5_Validating
+        AddHandler RB_cube6.CheckedChanged, AddressOf RB_cube6_CheckedChanged
+        AddHandler RB_cylinder6.CheckedChanged, AddressOf RB_cylinder6_CheckedChanged
+        AddHandler ChB_volume6.CheckedChanged, AddressOf ChB_volume6_CheckedChanged
+        AddHandler RES6.SelectedIndexChanged, AddressOf RES6_SelectedIndexChanged
+        AddHandler RES6.Validating, AddressOf Res6_Validating
+        AddHandler SLAVE_ADDR6.Validating, AddressOf SLAVE_ADDR6_Validating
+        AddHandler RB_cube7.CheckedChanged, AddressOf RB_cube7_CheckedChanged
+        AddHandler RB_cylinder7.CheckedChanged, AddressOf RB_cylinder7_CheckedChanged
+        AddHandler ChB_volume7.CheckedChanged, AddressOf ChB_volume7_CheckedChanged
+        AddHandler RES7.SelectedIndexChanged, AddressOf RES7_SelectedIndexChanged
+        AddHandler RES7.Validating, AddressOf Res7_Validating
+        AddHandler SLAVE_ADDR7.Validating, AddressOf SLAVE_ADDR7_Validating
+        AddHandler RB_cube8.CheckedChanged, AddressOf RB_cube8_CheckedChanged
+        AddHandler RB_cylinder8.CheckedChanged, AddressOf RB_cylinder8_CheckedChanged
+        AddHandler ChB_volume8.CheckedChanged, AddressOf ChB_volume8_CheckedChanged
+        AddHandler RES8.SelectedIndexChanged, AddressOf RES8_SelectedIndexChanged
+        AddHandler RES8.Validating, AddressOf Res8_Validating
+        AddHandler SLAVE_ADDR8.Validating, AddressOf SLAVE_ADDR8_Validating
+        AddHandler RB_cube9.CheckedChanged, AddressOf RB_cube9_CheckedChanged
+        AddHandler RB_cylinder9.CheckedChanged, AddressOf RB_cylinder9_CheckedChanged
+
+        RES_val = 10
+        RES_val2 = 10
+        RES_val3 = 10
+        RES_val4 = 10
+        RES_val5 = 10
+        RES_val6 = 10
+        RES_val7 = 10
+        RES_val8 = 10
+        RES_val9 = 10
+        RES_val10 = 10
+        Tank_check = 10
+    End Sub
+
     '==========Config device 1 ===============
     '==============Config device 1 =============================
 
@@ -1002,6 +1065,192 @@ Partial Public Class Form1
         Cube_l9.Enabled = False
         Radius9.Enabled = True 'If radian radiobox is checked
 
+
+    End Sub
+
+    '--- Check Box for volume capacity calculation is activate
+
+    Private Sub ChB_volume9_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ChB_volume9.CheckedChanged
+
+        If (ChB_volume9.Checked) Then
+
+            RB_cube9.Enabled = True
+            RB_cylinder9.Enabled = True
+
+            If (RB_cube9.Checked) Then
+                Cube_w9.Enabled = True
+                Cube_l9.Enabled = True
+                Radius9.Enabled = False
+            Else
+                Cube_w9.Enabled = False
+                Cube_l9.Enabled = False
+                Radius9.Enabled = True
+            End If
+
+        Else
+
+            RB_cube9.Enabled = False
+            RB_cylinder9.Enabled = False
+            Cube_w9.Enabled = False
+            Cube_l9.Enabled = False
+            Radius9.Enabled = False
+
+        End If
+
+    End Sub
+
+    Private Sub RES9_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles RES9.SelectedIndexChanged
+
+        If RES9.Text = "cm" Then
+            Res_Empty9.Text = "cm"
+            Res_Full9.Text = "cm"
+            Res_tank_level9.Text = "cm"
+        Else
+            Res_Empty9.Text = "mm"
+            Res_Full9.Text = "mm"
+            Res_tank_level9.Text = "mm"
+        End If
+
+    End Sub
+
+    Private Sub Res9_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles RES9.Validating
+
+        If RES9.Text = "cm" Then
+            RES_val9 = 10
+            Res_Empty9.Text = "cm"
+            Res_Full9.Text = "cm"
+
+            MsgBox("The resolution is setup to (cm) ..." & Environment.NewLine & "So Empty & Full value should be write to (cm)", MsgBoxStyle.Exclamation)
+        ElseIf RES9.Text = "mm" Then
+            RES_val9 = 1
+            Res_Empty9.Text = "mm"
+            Res_Full9.Text = "mm"
+
+            MsgBox("The resolution is setup to (mm) ..." & Environment.NewLine & "So Empty & Full value should be write to (mm)", MsgBoxStyle.Exclamation)
+        End If
+
+    End Sub
+
+    Private Sub SLAVE_ADDR9_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SLAVE_ADDR9.Validating
+        Dim slave_value As Integer = 0
+        If (Int32.TryParse(SLAVE_ADDR9.Text, slave_value)) Then
+            If (old_slave_addr9 = SLAVE_ADDR9.Text) Then
+
+            Else
+                If (slave_value < 1 Or slave_value > 247) Then
+                    MsgBox("        The Slave address should be between 1 to 247", MsgBoxStyle.Exclamation)
+
+                    ' Device 9 falls back to "9".
+                    SLAVE_ADDR9.Text = 9
+                End If
+            End If
+        Else
+            'Its not a number
+        End If
+
+    End Sub
+
+    'Devices 10
+    Private Sub Tank_name10_TextChanged(sender As System.Object, e As System.EventArgs) Handles Tank_name10.TextChanged
+        GB_tank10.Text = Tank_name10.Text 'Copy name for place hold on Groupe BOX tank 10
+    End Sub
+    Private Sub RB_cube10_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RB_cube10.CheckedChanged
+        RB_cube10.AllowDrop = True
+        RB_cylinder10.AllowDrop = False
+
+        Radius10.Enabled = False
+        Cube_w10.Enabled = True
+        Cube_l10.Enabled = True
+    End Sub
+    Private Sub RB_cylinder10_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RB_cylinder10.CheckedChanged
+        RB_cube10.AllowDrop = False
+        RB_cylinder10.AllowDrop = True
+
+        Cube_w10.Enabled = False
+        Cube_l10.Enabled = False
+        Radius10.Enabled = True 'If radian radiobox is checked
+
+    End Sub
+
+    '--- Check Box for volume capacity calculation is activate
+
+    Private Sub ChB_volume10_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ChB_volume10.CheckedChanged
+
+        If (ChB_volume10.Checked) Then
+
+            RB_cube10.Enabled = True
+            RB_cylinder10.Enabled = True
+
+            If (RB_cube10.Checked) Then
+                Cube_w10.Enabled = True
+                Cube_l10.Enabled = True
+                Radius10.Enabled = False
+            Else
+                Cube_w10.Enabled = False
+                Cube_l10.Enabled = False
+                Radius10.Enabled = True
+            End If
+
+        Else
+
+            RB_cube10.Enabled = False
+            RB_cylinder10.Enabled = False
+            Cube_w10.Enabled = False
+            Cube_l10.Enabled = False
+            Radius10.Enabled = False
+
+        End If
+
+    End Sub
+
+    Private Sub RES10_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles RES10.SelectedIndexChanged
+
+        If RES10.Text = "cm" Then
+            Res_Empty10.Text = "cm"
+            Res_Full10.Text = "cm"
+            Res_tank_level10.Text = "cm"
+        Else
+            Res_Empty10.Text = "mm"
+            Res_Full10.Text = "mm"
+            Res_tank_level10.Text = "mm"
+        End If
+
+    End Sub
+
+    Private Sub Res10_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles RES10.Validating
+
+        If RES10.Text = "cm" Then
+            RES_val10 = 10
+            Res_Empty10.Text = "cm"
+            Res_Full10.Text = "cm"
+
+            MsgBox("The resolution is setup to (cm) ..." & Environment.NewLine & "So Empty & Full value should be write to (cm)", MsgBoxStyle.Exclamation)
+        ElseIf RES10.Text = "mm" Then
+            RES_val10 = 1
+            Res_Empty10.Text = "mm"
+            Res_Full10.Text = "mm"
+
+            MsgBox("The resolution is setup to (mm) ..." & Environment.NewLine & "So Empty & Full value should be write to (mm)", MsgBoxStyle.Exclamation)
+        End If
+
+    End Sub
+
+    Private Sub SLAVE_ADDR10_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SLAVE_ADDR10.Validating
+        Dim slave_value As Integer = 0
+        If (Int32.TryParse(SLAVE_ADDR10.Text, slave_value)) Then
+            If (old_slave_addr10 = SLAVE_ADDR10.Text) Then
+
+            Else
+                If (slave_value < 1 Or slave_value > 247) Then
+                    MsgBox("        The Slave address should be between 1 to 247", MsgBoxStyle.Exclamation)
+
+                    ' Device 10 falls back to "10".
+                    SLAVE_ADDR10.Text = 10
+                End If
+            End If
+        Else
+            'Its not a number
+        End If
 
     End Sub
 

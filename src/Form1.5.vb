@@ -11,6 +11,225 @@ Partial Public Class Form1
 
 #Region "tank parameters"
 
+    Private Sub Tank1ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Tank1ToolStripMenuItem.Click
+        TabControl1.Visible = True
+        TabControl2.Visible = False
+        TabControl3.Visible = False
+        TabControl4.Visible = False
+        TabControl5.Visible = False
+        TabControl6.Visible = False
+        TabControl7.Visible = False
+        TabControl8.Visible = False
+        TabControl9.Visible = False
+        TabControl10.Visible = False
+
+        SLAVE_ADDR2.Text = 0
+        SLAVE_ADDR3.Text = 0
+        SLAVE_ADDR4.Text = 0
+        SLAVE_ADDR5.Text = 0
+        SLAVE_ADDR6.Text = 0
+        SLAVE_ADDR7.Text = 0
+        SLAVE_ADDR8.Text = 0
+        SLAVE_ADDR9.Text = 0
+        SLAVE_ADDR10.Text = 0
+
+        Me.Size = New System.Drawing.Size(254, 538)
+
+        'Tank 1 tool strip menu items
+        Tank1ToolStripMenuItem.Checked = True
+        Tank2ToolStripMenuItem.Checked = False
+        Tank3ToolStripMenuItem.Checked = False
+        Tank4ToolStripMenuItem.Checked = False
+        Tank5ToolStripMenuItem.Checked = False
+        Tank6ToolStripMenuItem.Checked = False
+        Tank7ToolStripMenuItem.Checked = False
+        Tank8ToolStripMenuItem.Checked = False
+        Tank9ToolStripMenuItem.Checked = False
+        Tank10ToolStripMenuItem.Checked = False
+
+        Tank_check = 1
+    End Sub
+
+    Private Sub Tank2ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Tank2ToolStripMenuItem.Click
+        TabControl1.Visible = True
+        TabControl2.Visible = True
+        TabControl3.Visible = False
+        TabControl4.Visible = False
+        TabControl5.Visible = False
+        TabControl6.Visible = False
+        TabControl7.Visible = False
+        TabControl8.Visible = False
+        TabControl9.Visible = False
+        TabControl10.Visible = False
+
+        SLAVE_ADDR3.Text = 0
+        SLAVE_ADDR4.Text = 0
+        SLAVE_ADDR5.Text = 0
+        SLAVE_ADDR6.Text = 0
+        SLAVE_ADDR7.Text = 0
+        SLAVE_ADDR8.Text = 0
+        SLAVE_ADDR9.Text = 0
+        SLAVE_ADDR10.Text = 0
+
+        Me.Size = New System.Drawing.Size(496, 538)
+
+        'Tank 2 tool strip menu items
+        Tank1ToolStripMenuItem.Checked = False
+        Tank2ToolStripMenuItem.Checked = True
+        Tank3ToolStripMenuItem.Checked = False
+        Tank4ToolStripMenuItem.Checked = False
+        Tank5ToolStripMenuItem.Checked = False
+        Tank6ToolStripMenuItem.Checked = False
+        Tank7ToolStripMenuItem.Checked = False
+        Tank8ToolStripMenuItem.Checked = False
+        Tank9ToolStripMenuItem.Checked = False
+        Tank10ToolStripMenuItem.Checked = False
+
+        Tank_check = 2
+    End Sub
+
+    Private Sub Tank3ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Tank3ToolStripMenuItem.Click
+        TabControl1.Visible = True
+        TabControl2.Visible = True
+        TabControl3.Visible = True
+        TabControl4.Visible = False
+        TabControl5.Visible = False
+        TabControl6.Visible = False
+        TabControl7.Visible = False
+        TabControl8.Visible = False
+        TabControl9.Visible = False
+        TabControl10.Visible = False
+
+        SLAVE_ADDR4.Text = 0
+        SLAVE_ADDR5.Text = 0
+        SLAVE_ADDR6.Text = 0
+        SLAVE_ADDR7.Text = 0
+        SLAVE_ADDR8.Text = 0
+        SLAVE_ADDR9.Text = 0
+        SLAVE_ADDR10.Text = 0
+
+        Me.Size = New System.Drawing.Size(738, 538)
+
+        'Tank 3 tool strip menu items
+        Tank1ToolStripMenuItem.Checked = False
+        Tank2ToolStripMenuItem.Checked = False
+        Tank3ToolStripMenuItem.Checked = True
+        Tank4ToolStripMenuItem.Checked = False
+        Tank5ToolStripMenuItem.Checked = False
+        Tank6ToolStripMenuItem.Checked = False
+        Tank7ToolStripMenuItem.Checked = False
+        Tank8ToolStripMenuItem.Checked = False
+        Tank9ToolStripMenuItem.Checked = False
+        Tank10ToolStripMenuItem.Checked = False
+
+        Tank_check = 3
+    End Sub
+
+    Private Sub Tank4ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Tank4ToolStripMenuItem.Click
+        TabControl1.Visible = True
+        TabControl2.Visible = True
+        TabControl3.Visible = True
+        TabControl4.Visible = True
+        TabControl5.Visible = False
+        TabControl6.Visible = False
+        TabControl7.Visible = False
+        TabControl8.Visible = False
+        TabControl9.Visible = False
+        TabControl10.Visible = False
+
+        SLAVE_ADDR5.Text = 0
+        SLAVE_ADDR6.Text = 0
+        SLAVE_ADDR7.Text = 0
+        SLAVE_ADDR8.Text = 0
+        SLAVE_ADDR9.Text = 0
+        SLAVE_ADDR10.Text = 0
+
+        Me.Size = New System.Drawing.Size(980, 538)
+
+        'Tank 4 tool strip menu items
+        Tank1ToolStripMenuItem.Checked = False
+        Tank2ToolStripMenuItem.Checked = False
+        Tank3ToolStripMenuItem.Checked = False
+        Tank4ToolStripMenuItem.Checked = True
+        Tank5ToolStripMenuItem.Checked = False
+        Tank6ToolStripMenuItem.Checked = False
+        Tank7ToolStripMenuItem.Checked = False
+        Tank8ToolStripMenuItem.Checked = False
+        Tank9ToolStripMenuItem.Checked = False
+        Tank10ToolStripMenuItem.Checked = False
+
+        Tank_check = 4
+    End Sub
+
+    Private Sub Tank5ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Tank5ToolStripMenuItem.Click
+        TabControl1.Visible = True
+        TabControl2.Visible = True
+        TabControl3.Visible = True
+        TabControl4.Visible = True
+        TabControl5.Visible = True
+        TabControl6.Visible = False
+        TabControl7.Visible = False
+        TabControl8.Visible = False
+        TabControl9.Visible = False
+        TabControl10.Visible = False
+
+        SLAVE_ADDR6.Text = 0
+        SLAVE_ADDR7.Text = 0
+        SLAVE_ADDR8.Text = 0
+        SLAVE_ADDR9.Text = 0
+        SLAVE_ADDR10.Text = 0
+
+        Me.Size = New System.Drawing.Size(1222, 538)
+
+        'Tank 5 tool strip menu items
+        Tank1ToolStripMenuItem.Checked = False
+        Tank2ToolStripMenuItem.Checked = False
+        Tank3ToolStripMenuItem.Checked = False
+        Tank4ToolStripMenuItem.Checked = False
+        Tank5ToolStripMenuItem.Checked = True
+        Tank6ToolStripMenuItem.Checked = False
+        Tank7ToolStripMenuItem.Checked = False
+        Tank8ToolStripMenuItem.Checked = False
+        Tank9ToolStripMenuItem.Checked = False
+        Tank10ToolStripMenuItem.Checked = False
+
+        Tank_check = 5
+    End Sub
+
+    Private Sub Tank6ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Tank6ToolStripMenuItem.Click
+        TabControl1.Visible = True
+        TabControl2.Visible = True
+        TabControl3.Visible = True
+        TabControl4.Visible = True
+        TabControl5.Visible = True
+        TabControl6.Visible = True
+        TabControl7.Visible = False
+        TabControl8.Visible = False
+        TabControl9.Visible = False
+        TabControl10.Visible = False
+
+        SLAVE_ADDR7.Text = 0
+        SLAVE_ADDR8.Text = 0
+        SLAVE_ADDR9.Text = 0
+        SLAVE_ADDR10.Text = 0
+
+        Me.Size = New System.Drawing.Size(1222, 958)
+
+        'Tank 6 tool strip menu items
+        Tank1ToolStripMenuItem.Checked = False
+        Tank2ToolStripMenuItem.Checked = False
+        Tank3ToolStripMenuItem.Checked = False
+        Tank4ToolStripMenuItem.Checked = False
+        Tank5ToolStripMenuItem.Checked = False
+        Tank6ToolStripMenuItem.Checked = True
+        Tank7ToolStripMenuItem.Checked = False
+        Tank8ToolStripMenuItem.Checked = False
+        Tank9ToolStripMenuItem.Checked = False
+        Tank10ToolStripMenuItem.Checked = False
+
+        Tank_check = 6
+    End Sub
+
     ''' <summary>
     ''' Shows the first seven tank panels, hides the other three and makes this the only checked
     ''' tank item.
@@ -263,7 +482,7 @@ Partial Public Class Form1
     ''' Clears each tank's table, its chart on Form3 and its counter together, for all ten tanks
     ''' whether shown or not.
     ''' </summary>
-    Private Sub ReviewAllDataToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ReviewAllDataToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReviewAllDataToolStripMenuItem.Click
 
         'DATA1
         DataGridView1.Rows.Clear()
