@@ -3,10 +3,13 @@
 set -eu
 cd "$(dirname "$0")"
 dotnet build src/SerialPortInterface.vbproj -nologo -v quiet
+# Lets SerialPort open the pseudo-terminal of the sensor stand-in (stubs/sensors.sh); a real
+# serial port is left alone.
+gcc -shared -fPIC -O2 -o stubs/ptyserial/libptyserial.so stubs/ptyserial/ptyserial.c -ldl
 export MONO_IOMAP=all
 # Mono's registry lacks HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run, which
 # every Windows host has and Window > Self Run writes to: make it as Windows has it.
 mkdir -p /etc/mono/registry/LocalMachine/software/microsoft/windows/currentversion/run
-run=(mono src/bin/Debug/net48/SerialPortInterface.exe)
+run=(env LD_PRELOAD="$PWD/stubs/ptyserial/libptyserial.so" mono src/bin/Debug/net48/SerialPortInterface.exe)
 if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1280x1024x24" "${run[@]}"); fi
 exec "${run[@]}"

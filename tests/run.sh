@@ -4,9 +4,10 @@
 set -eu
 cd "$(dirname "$0")/.."
 dotnet build tests/SerialPortInterface.Tests/SerialPortInterface.Tests.vbproj -nologo -v quiet
+gcc -shared -fPIC -O2 -o stubs/ptyserial/libptyserial.so stubs/ptyserial/ptyserial.c -ldl
 out=tests/SerialPortInterface.Tests/bin/Debug/net48
 export MONO_IOMAP=all
-run=(mono "$out/xunit.console.exe" "$out/SerialPortInterface.Tests.dll" -parallel none)
+run=(env LD_PRELOAD="$PWD/stubs/ptyserial/libptyserial.so" mono "$out/xunit.console.exe" "$out/SerialPortInterface.Tests.dll" -parallel none -noshadow)
 if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1280x1024x24" "${run[@]}"); fi
 set +e
 "${run[@]}" | tee /tmp/xunit-output.$$

@@ -228,7 +228,10 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Sub
     End Class
 
-    ''' <summary>The control on which a group of shapes is drawn, in the order they were added.</summary>
+    ''' <summary>
+    ''' The control on which a group of shapes is drawn. As with controls, the first shape in the
+    ''' collection is the top one, so the shapes are painted from the last to the first.
+    ''' </summary>
     Public Class ShapeContainer
         Inherits UserControl
         Private ReadOnly _shapes As ShapeCollection
@@ -247,8 +250,8 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            For Each s In _shapes
-                s.Draw(e.Graphics)
+            For i = _shapes.Count - 1 To 0 Step -1
+                _shapes(i).Draw(e.Graphics)
             Next
         End Sub
     End Class

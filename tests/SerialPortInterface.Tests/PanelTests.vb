@@ -50,7 +50,7 @@ Public Class PanelTests
                                            f.SLAVE_ADDR6.Select()
                                            f.SLAVE_ADDR6.Text = "247"
                                            f.Tank_name6.Select()
-                                       End Sub, 2))
+                                       End Sub))
             Assert.Equal("247", program.Invoke(Function() f.SLAVE_ADDR6.Text))
         End Using
     End Sub

@@ -46,24 +46,37 @@ Friend NotInheritable Class RunningProgram
     End Function
 
     ''' <summary>
-    ''' Starts the action on the program's thread, waits for the message box that it opens and
-    ''' closes it; returns the box's text and caption, or Nothing when none opened.
+    ''' Starts the action on the program's thread and answers each box that it opens, typing the
+    ''' given words into those that ask, in turn; returns the boxes' texts, or Nothing when none
+    ''' opened.
     ''' </summary>
-    Public Function Answer(action As Action, Optional seconds As Integer = 10) As String
+    Public Function Answer(action As Action, ParamArray typed As String()) As String
         Dim done = Main.BeginInvoke(action)
-        Dim until = Date.Now.AddSeconds(seconds)
-        Do
+        Dim words As String = Nothing
+        Dim answered = 0
+        Dim until = Date.Now.AddSeconds(20)
+        Do Until done.IsCompleted
+            If Date.Now > until Then Throw New TimeoutException("the action did not end")
             Dim boxes = MessageBoxes()
             If boxes.Length > 0 Then
-                Dim words = Invoke(Function() BoxText(boxes(0)))
-                Invoke(Sub() boxes(0).DialogResult = DialogResult.OK)
-                Main.EndInvoke(done)
-                Return words
+                Dim box = boxes(0)
+                Dim reply = If(answered < typed.Length, typed(answered), Nothing)
+                answered += 1
+                words &= Invoke(Function() BoxText(box)) & vbLf
+                Invoke(Sub()
+                           Dim field = AllControls(box).OfType(Of TextBox)().FirstOrDefault()
+                           If reply IsNot Nothing AndAlso field IsNot Nothing Then field.Text = reply
+                           box.DialogResult = DialogResult.OK
+                       End Sub)
             End If
-            If done.IsCompleted Then Return Nothing
             Thread.Sleep(50)
-        Loop While Date.Now < until
-        Return Nothing
+        Loop
+        Main.EndInvoke(done)
+        Return words
+    End Function
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
     Private Shared Function BoxText(box As Form) As String
