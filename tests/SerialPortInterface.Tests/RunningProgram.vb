@@ -42,6 +42,7 @@ Friend NotInheritable Class RunningProgram
 
     ''' <summary>The forms that are open, other than the program's own windows.</summary>
     Private Function MessageBoxes() As Form()
+        If Main.IsDisposed OrElse Not Main.IsHandleCreated Then Return {}
         Return Invoke(Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Assembly IsNot GetType(Form1).Assembly AndAlso f.Visible).ToArray())
     End Function
 
@@ -64,9 +65,16 @@ Friend NotInheritable Class RunningProgram
                 answered += 1
                 words &= Invoke(Function() BoxText(box)) & vbLf
                 Invoke(Sub()
-                           Dim field = AllControls(box).OfType(Of TextBox)().FirstOrDefault()
+                           ' The answer goes into the box's text field: a TextBox, or the file
+                           ' name's ComboBox of a file dialog; then its accept button is pressed.
+                           Dim field = If(CType(AllControls(box).OfType(Of TextBox)().FirstOrDefault(), Control),
+                                          AllControls(box).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.Text <> ""))
                            If reply IsNot Nothing AndAlso field IsNot Nothing Then field.Text = reply
-                           box.DialogResult = DialogResult.OK
+                           If box.AcceptButton IsNot Nothing Then
+                               box.AcceptButton.PerformClick()
+                           Else
+                               box.DialogResult = DialogResult.OK
+                           End If
                        End Sub)
             End If
             Thread.Sleep(50)
@@ -87,6 +95,11 @@ Friend NotInheritable Class RunningProgram
         Return words
     End Function
 
+    ''' <summary>Whether the program's loop has ended, within ten seconds.</summary>
+    Public Function Ended() As Boolean
+        Return appThread.Join(10000)
+    End Function
+
     ''' <summary>Lets the program's loop run for the given time.</summary>
     Public Sub Wait(milliseconds As Integer)
         Thread.Sleep(milliseconds)
@@ -95,6 +108,7 @@ Friend NotInheritable Class RunningProgram
 
     ''' <summary>Closes the main window, answering the boxes that closing opens, and waits for the program to end.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
+        If Not appThread.IsAlive Then Return
         Main.BeginInvoke(Sub() Main.Close())
         Dim until = Date.Now.AddSeconds(30)
         Do Until appThread.Join(100) OrElse Date.Now > until
