@@ -11,5 +11,5 @@ export MONO_IOMAP=all
 # every Windows host has and Window > Self Run writes to: make it as Windows has it.
 mkdir -p /etc/mono/registry/LocalMachine/software/microsoft/windows/currentversion/run
 run=(env LD_PRELOAD="$PWD/stubs/ptyserial/libptyserial.so" mono src/bin/Debug/net48/SerialPortInterface.exe)
-if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1280x1024x24" "${run[@]}"); fi
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1600x1200x24" "${run[@]}"); fi
 exec "${run[@]}"

@@ -8,7 +8,7 @@ gcc -shared -fPIC -O2 -o stubs/ptyserial/libptyserial.so stubs/ptyserial/ptyseri
 out=tests/SerialPortInterface.Tests/bin/Debug/net48
 export MONO_IOMAP=all
 run=(env LD_PRELOAD="$PWD/stubs/ptyserial/libptyserial.so" mono "$out/xunit.console.exe" "$out/SerialPortInterface.Tests.dll" -parallel none -noshadow)
-if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1280x1024x24" "${run[@]}"); fi
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1600x1200x24" "${run[@]}"); fi
 set +e
 "${run[@]}" | tee /tmp/xunit-output.$$
 status=${PIPESTATUS[0]}
