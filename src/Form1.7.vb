@@ -78,11 +78,9 @@ Partial Public Class Form1
         Next
     End Sub
 
+    ''' <summary>Stops polling as Modbus Stop does, closing the port, and ends the program.</summary>
     Private Sub CloseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseToolStripMenuItem.Click
-        Timer1.Stop()
-        If SerialPort1.IsOpen Then
-            SerialPort1.Close()
-        End If
+        StopToolStripMenuItem_Click(sender, e)
         Me.Close()
     End Sub
 #End Region

@@ -12,6 +12,13 @@ if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1600x1200x24" "${r
 set +e
 "${run[@]}" | tee /tmp/xunit-output.$$
 status=${PIPESTATUS[0]}
+# Mono 6.8 now and then dies of a SIGSEGV in native code (seen once in some thirty runs, no
+# stack printed); a runner killed so, with no summary, runs the tests once more.
+if [ "$status" -ge 128 ] && ! grep -q "Total: " /tmp/xunit-output.$$; then
+  echo "the test runner died (exit $status); running the tests again"
+  "${run[@]}" | tee /tmp/xunit-output.$$
+  status=${PIPESTATUS[0]}
+fi
 set -e
 # The plain closing line, from xunit's summary.
 awk '/Total: [0-9]+, Errors/ { gsub(/,/, ""); t=$3; e=$5; f=$7; s=$9; print (t-e-f-s) " passed, " (e+f) " failed, " s " skipped" }' /tmp/xunit-output.$$
