@@ -7,6 +7,9 @@ dotnet build src/SerialPortInterface.vbproj -nologo -v quiet
 # serial port is left alone.
 gcc -shared -fPIC -O2 -o stubs/ptyserial/libptyserial.so stubs/ptyserial/ptyserial.c -ldl
 export MONO_IOMAP=all
+# The forms' font, Microsoft Sans Serif, resolves to the metric-compatible Liberation Sans, so
+# that Mono lays the windows out at their designed size (fonts.conf).
+export FONTCONFIG_FILE="$PWD/fonts.conf"
 # Mono's registry lacks HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run, which
 # every Windows host has and Window > Self Run writes to: make it as Windows has it.
 mkdir -p /etc/mono/registry/LocalMachine/software/microsoft/windows/currentversion/run

@@ -7,6 +7,9 @@ dotnet build tests/SerialPortInterface.Tests/SerialPortInterface.Tests.vbproj -n
 gcc -shared -fPIC -O2 -o stubs/ptyserial/libptyserial.so stubs/ptyserial/ptyserial.c -ldl
 out=tests/SerialPortInterface.Tests/bin/Debug/net48
 export MONO_IOMAP=all
+# The forms' font, Microsoft Sans Serif, resolves to the metric-compatible Liberation Sans, so
+# that Mono lays the windows out at their designed size (fonts.conf).
+export FONTCONFIG_FILE="$PWD/fonts.conf"
 run=(env LD_PRELOAD="$PWD/stubs/ptyserial/libptyserial.so" mono "$out/xunit.console.exe" "$out/SerialPortInterface.Tests.dll" -parallel none -noshadow)
 if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1600x1200x24" "${run[@]}"); fi
 set +e

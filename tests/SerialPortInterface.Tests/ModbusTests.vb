@@ -103,4 +103,20 @@ Public Class ModbusTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TimeSettingSetsThePollingIntervalAndChecksOnlyTheChosenItem()
+        Using program As New RunningProgram()
+            Dim f = program.Main
+            Dim items = program.Invoke(Function() {f.SecondeToolStripMenuItem5, f.SecondeToolStripMenuItem6, f.SecondeToolStripMenuItem7, f.SecondeToolStripMenuItem8, f.SecondeToolStripMenuItem9})
+            program.Invoke(Sub() f.SecondeToolStripMenuItem9.PerformClick())
+            Assert.Equal(1000, program.Invoke(Function() f.Timer1.Interval))
+            Assert.Equal({False, False, False, False, True}, program.Invoke(Function() items.Select(Function(i) i.Checked).ToArray()))
+
+            ' Clicking the checked item again unchecks it and leaves the interval as it was.
+            program.Invoke(Sub() f.SecondeToolStripMenuItem9.PerformClick())
+            Assert.Equal(1000, program.Invoke(Function() f.Timer1.Interval))
+            Assert.False(program.Invoke(Function() items.Any(Function(i) i.Checked)))
+        End Using
+    End Sub
+
 End Class

@@ -67,6 +67,21 @@ Public Class PanelTests
             Assert.True(program.Invoke(Function() f.Tank3ToolStripMenuItem.Checked AndAlso Not f.Tank10ToolStripMenuItem.Checked))
             Assert.Equal("3", program.Field("Tank_check"))
             Assert.True(program.Invoke(Function() f.Width) < wide)
+            ' At the designed layout the smaller window holds the third panel whole.
+            Assert.True(program.Invoke(Function() f.ClientRectangle.Contains(f.TabControl3.Bounds)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ViewSplineDataOpensTheChartsAtTheSizeForTheTanksShown()
+        Using program As New RunningProgram()
+            Dim f = program.Main
+            program.Invoke(Sub() f.Tank3ToolStripMenuItem.PerformClick())
+            program.Invoke(Sub() f.ViewChartDataToolStripMenuItem.PerformClick())
+            Dim charts = program.Invoke(Function() Global.Serial_Port_Interface.My.MyProject.Forms.Form3)
+            Assert.True(program.Invoke(Function() charts.Visible))
+            Assert.Equal(New Size(1222, 420), program.Invoke(Function() charts.Size))
+            Assert.True(program.Invoke(Function() charts.ClientRectangle.Contains(charts.Chart3.Bounds)))
         End Using
     End Sub
 
