@@ -31,7 +31,7 @@ Partial Public Class Form1
                         text = Tank_level.Text * Cube_w.Text * Cube_l.Text / 1000000
                         Tank_volume.Text = Format(Val(text), "##.##")
                     ElseIf RES.Text = "mm" Then
-                        text = Tank_level.Text * Cube_w.Text * Cube_l.Text / 10000000
+                        text = Tank_level.Text * Cube_w.Text * Cube_l.Text / 1000000000
                         Tank_volume.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -41,7 +41,7 @@ Partial Public Class Form1
                         text = Tank_level.Text * Radius.Text * Radius.Text * 3.14159 / 1000000
                         Tank_volume.Text = Format(Val(text), "##.##")
                     ElseIf RES.Text = "mm" Then
-                        text = Tank_level.Text * Radius.Text * Radius.Text * 3.14159 / 10000000
+                        text = Tank_level.Text * Radius.Text * Radius.Text * 3.14159 / 1000000000
                         Tank_volume.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -120,7 +120,7 @@ Partial Public Class Form1
                         text = Tank_level2.Text * Cube_w2.Text * Cube_l2.Text / 1000000
                         Tank_volume2.Text = Format(Val(text), "##.##")
                     ElseIf RES2.Text = "mm" Then
-                        text = Tank_level2.Text * Cube_w2.Text * Cube_l2.Text / 10000000
+                        text = Tank_level2.Text * Cube_w2.Text * Cube_l2.Text / 1000000000
                         Tank_volume2.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -128,7 +128,7 @@ Partial Public Class Form1
                         text = Tank_level2.Text * Radius2.Text * Radius2.Text * 3.14159 / 1000000
                         Tank_volume2.Text = Format(Val(text), "##.##")
                     ElseIf RES2.Text = "mm" Then
-                        text = Tank_level2.Text * Radius2.Text * Radius2.Text * 3.14159 / 10000000
+                        text = Tank_level2.Text * Radius2.Text * Radius2.Text * 3.14159 / 1000000000
                         Tank_volume2.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -179,7 +179,7 @@ Partial Public Class Form1
                         text = Tank_level3.Text * Cube_w3.Text * Cube_l3.Text / 1000000
                         Tank_volume3.Text = Format(Val(text), "##.##")
                     ElseIf RES3.Text = "mm" Then
-                        text = Tank_level3.Text * Cube_w3.Text * Cube_l3.Text / 10000000
+                        text = Tank_level3.Text * Cube_w3.Text * Cube_l3.Text / 1000000000
                         Tank_volume3.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -187,7 +187,7 @@ Partial Public Class Form1
                         text = Tank_level3.Text * Radius3.Text * Radius3.Text * 3.14159 / 1000000
                         Tank_volume3.Text = Format(Val(text), "##.##")
                     ElseIf RES3.Text = "mm" Then
-                        text = Tank_level3.Text * Radius3.Text * Radius3.Text * 3.14159 / 10000000
+                        text = Tank_level3.Text * Radius3.Text * Radius3.Text * 3.14159 / 1000000000
                         Tank_volume3.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -236,7 +236,7 @@ Partial Public Class Form1
                         text = Tank_level4.Text * Cube_w4.Text * Cube_l4.Text / 1000000
                         Tank_volume4.Text = Format(Val(text), "##.##")
                     ElseIf RES4.Text = "mm" Then
-                        text = Tank_level4.Text * Cube_w4.Text * Cube_l4.Text / 10000000
+                        text = Tank_level4.Text * Cube_w4.Text * Cube_l4.Text / 1000000000
                         Tank_volume4.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -244,7 +244,7 @@ Partial Public Class Form1
                         text = Tank_level4.Text * Radius4.Text * Radius4.Text * 3.14159 / 1000000
                         Tank_volume4.Text = Format(Val(text), "##.##")
                     ElseIf RES4.Text = "mm" Then
-                        text = Tank_level4.Text * Radius4.Text * Radius4.Text * 3.14159 / 10000000
+                        text = Tank_level4.Text * Radius4.Text * Radius4.Text * 3.14159 / 1000000000
                         Tank_volume4.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -292,7 +292,7 @@ Partial Public Class Form1
                         text = Tank_level5.Text * Cube_w5.Text * Cube_l5.Text / 1000000
                         Tank_volume5.Text = Format(Val(text), "##.##")
                     ElseIf RES5.Text = "mm" Then
-                        text = Tank_level5.Text * Cube_w5.Text * Cube_l5.Text / 10000000
+                        text = Tank_level5.Text * Cube_w5.Text * Cube_l5.Text / 1000000000
                         Tank_volume5.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -300,7 +300,7 @@ Partial Public Class Form1
                         text = Tank_level5.Text * Radius5.Text * Radius5.Text * 3.14159 / 1000000
                         Tank_volume5.Text = Format(Val(text), "##.##")
                     ElseIf RES5.Text = "mm" Then
-                        text = Tank_level5.Text * Radius5.Text * Radius5.Text * 3.14159 / 10000000
+                        text = Tank_level5.Text * Radius5.Text * Radius5.Text * 3.14159 / 1000000000
                         Tank_volume5.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -348,7 +348,7 @@ Partial Public Class Form1
                         text = Tank_level6.Text * Cube_w6.Text * Cube_l6.Text / 1000000
                         Tank_volume6.Text = Format(Val(text), "##.##")
                     ElseIf RES6.Text = "mm" Then
-                        text = Tank_level6.Text * Cube_w6.Text * Cube_l6.Text / 10000000
+                        text = Tank_level6.Text * Cube_w6.Text * Cube_l6.Text / 1000000000
                         Tank_volume6.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -356,7 +356,7 @@ Partial Public Class Form1
                         text = Tank_level6.Text * Radius6.Text * Radius6.Text * 3.14159 / 1000000
                         Tank_volume6.Text = Format(Val(text), "##.##")
                     ElseIf RES6.Text = "mm" Then
-                        text = Tank_level6.Text * Radius6.Text * Radius6.Text * 3.14159 / 10000000
+                        text = Tank_level6.Text * Radius6.Text * Radius6.Text * 3.14159 / 1000000000
                         Tank_volume6.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -403,7 +403,7 @@ Partial Public Class Form1
                         text = Tank_level7.Text * Cube_w7.Text * Cube_l7.Text / 1000000
                         Tank_volume7.Text = Format(Val(text), "##.##")
                     ElseIf RES7.Text = "mm" Then
-                        text = Tank_level7.Text * Cube_w7.Text * Cube_l7.Text / 10000000
+                        text = Tank_level7.Text * Cube_w7.Text * Cube_l7.Text / 1000000000
                         Tank_volume7.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -411,7 +411,7 @@ Partial Public Class Form1
                         text = Tank_level7.Text * Radius7.Text * Radius7.Text * 3.14159 / 1000000
                         Tank_volume7.Text = Format(Val(text), "##.##")
                     ElseIf RES7.Text = "mm" Then
-                        text = Tank_level7.Text * Radius7.Text * Radius7.Text * 3.14159 / 10000000
+                        text = Tank_level7.Text * Radius7.Text * Radius7.Text * 3.14159 / 1000000000
                         Tank_volume7.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -458,7 +458,7 @@ Partial Public Class Form1
                         text = Tank_level8.Text * Cube_w8.Text * Cube_l8.Text / 1000000
                         Tank_volume8.Text = Format(Val(text), "##.##")
                     ElseIf RES8.Text = "mm" Then
-                        text = Tank_level8.Text * Cube_w8.Text * Cube_l8.Text / 10000000
+                        text = Tank_level8.Text * Cube_w8.Text * Cube_l8.Text / 1000000000
                         Tank_volume8.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -466,7 +466,7 @@ Partial Public Class Form1
                         text = Tank_level8.Text * Radius8.Text * Radius8.Text * 3.14159 / 1000000
                         Tank_volume8.Text = Format(Val(text), "##.##")
                     ElseIf RES8.Text = "mm" Then
-                        text = Tank_level8.Text * Radius8.Text * Radius8.Text * 3.14159 / 10000000
+                        text = Tank_level8.Text * Radius8.Text * Radius8.Text * 3.14159 / 1000000000
                         Tank_volume8.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -514,7 +514,7 @@ Partial Public Class Form1
                         text = Tank_level9.Text * Cube_w9.Text * Cube_l9.Text / 1000000
                         Tank_volume9.Text = Format(Val(text), "##.##")
                     ElseIf RES9.Text = "mm" Then
-                        text = Tank_level9.Text * Cube_w9.Text * Cube_l9.Text / 10000000
+                        text = Tank_level9.Text * Cube_w9.Text * Cube_l9.Text / 1000000000
                         Tank_volume9.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -522,7 +522,7 @@ Partial Public Class Form1
                         text = Tank_level9.Text * Radius9.Text * Radius9.Text * 3.14159 / 1000000
                         Tank_volume9.Text = Format(Val(text), "##.##")
                     ElseIf RES9.Text = "mm" Then
-                        text = Tank_level9.Text * Radius9.Text * Radius9.Text * 3.14159 / 10000000
+                        text = Tank_level9.Text * Radius9.Text * Radius9.Text * 3.14159 / 1000000000
                         Tank_volume9.Text = Format(Val(text), "##.##")
                     End If
                 End If
@@ -569,7 +569,7 @@ Partial Public Class Form1
                         text = Tank_level10.Text * Cube_w10.Text * Cube_l10.Text / 1000000
                         Tank_volume10.Text = Format(Val(text), "##.##")
                     ElseIf RES10.Text = "mm" Then
-                        text = Tank_level10.Text * Cube_w10.Text * Cube_l10.Text / 10000000
+                        text = Tank_level10.Text * Cube_w10.Text * Cube_l10.Text / 1000000000
                         Tank_volume10.Text = Format(Val(text), "##.##")
                     End If
                 Else
@@ -577,7 +577,7 @@ Partial Public Class Form1
                         text = Tank_level10.Text * Radius10.Text * Radius10.Text * 3.14159 / 1000000
                         Tank_volume10.Text = Format(Val(text), "##.##")
                     ElseIf RES10.Text = "mm" Then
-                        text = Tank_level10.Text * Radius10.Text * Radius10.Text * 3.14159 / 10000000
+                        text = Tank_level10.Text * Radius10.Text * Radius10.Text * 3.14159 / 1000000000
                         Tank_volume10.Text = Format(Val(text), "##.##")
                     End If
                 End If

@@ -533,15 +533,22 @@ Partial Public Class Form1
 
 #Region "Automcatic Run of program"
     ''' <summary>
-    ''' Adds a Run entry under HKEY_LOCAL_MACHINE, which needs administrator rights. The value name
-    ''' is the product name, so running this again overwrites the same entry instead of adding a
-    ''' second one.
+    ''' Adds a Run entry under HKEY_LOCAL_MACHINE, which needs administrator rights; without them a
+    ''' message says that the entry was not added. The value name is the product name, so running
+    ''' this again overwrites the same entry instead of adding a second one.
     ''' </summary>
     Private Sub AutomaticRunToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutomaticRunToolStripMenuItem.Click
         'https://msdn.microsoft.com/en-us/library/cc375733.aspx
-        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
+        Try
+            Using runKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                runKey.SetValue(Application.ProductName, Application.ExecutablePath)
+            End Using
+        Catch ex As Exception When TypeOf ex Is System.Security.SecurityException OrElse TypeOf ex Is UnauthorizedAccessException
+            MsgBox("Program not added to windows system startup: " & ex.Message, vbExclamation)
+            Exit Sub
+        End Try
 
-        ' Reached only if SetValue returned without an exception.
+        ' Reached only if the entry was written and its key closed without an exception.
         MsgBox("Program add to windows system startup", vbInformation)
     End Sub
 #End Region

@@ -90,4 +90,22 @@ Public Class FileTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SelfRunWithoutTheRightToWriteTheRunKeySaysItWasNotAdded()
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").Dispose()
+        ' Mono keeps the key's values in values.xml. A folder in its place can't be written, not
+        ' even by root, as the key can't be by a user without administrator rights.
+        Dim values = IO.Path.Combine(IO.Path.GetDirectoryName(Runtime.InteropServices.RuntimeEnvironment.SystemConfigurationFile), "..", "registry", "LocalMachine", "software", "microsoft", "windows", "currentversion", "run", "values.xml")
+        IO.File.Delete(values)
+        IO.Directory.CreateDirectory(values)
+        Try
+            Using program As New RunningProgram()
+                Dim box = program.Answer(Sub() program.Main.AutomaticRunToolStripMenuItem.PerformClick())
+                Assert.Contains("Program not added to windows system startup", box)
+            End Using
+        Finally
+            IO.Directory.Delete(values)
+        End Try
+    End Sub
+
 End Class

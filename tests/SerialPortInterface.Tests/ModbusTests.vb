@@ -81,11 +81,28 @@ Public Class ModbusTests
                                    f.RES.SelectedIndex = f.RES.Items.IndexOf("mm")
                                    f.Tank_name.Select()
                                End Sub)
+                program.Invoke(Sub()
+                                   f.ChB_volume.Checked = True
+                                   f.Cube_w.Text = "1000"
+                                   f.Cube_l.Text = "2000"
+                                   f.Radius.Text = "500"
+                               End Sub)
                 Run(program, line.ProgramPort)
                 line.ReadRequest()
                 line.Device.Write(New Byte() {1, 3, 4, 0, 100, 0, 20, &HBB, &HE3}, 0, 9)
                 line.ReadRequest()
-                Assert.Equal("1100 mm", program.Invoke(Function() f.Tank_level.Text & " " & f.Res_tank_level.Text))
+                ' 1100 × 1000 × 2000 mm³ is 2.2 m³.
+                Assert.Equal("1100 mm 2.2", program.Invoke(Function() f.Tank_level.Text & " " & f.Res_tank_level.Text & " " & f.Tank_volume.Text))
+
+                ' The cylinder: 1100 × 500 × 500 × 3.14159 mm³ is 0.86 m³.
+                program.Invoke(Sub() f.RB_cylinder.Checked = True)
+                For tank = 3 To 10
+                    line.ReadRequest()
+                Next
+                Assert.Equal(CByte(1), line.ReadRequest()(0))
+                line.Device.Write(New Byte() {1, 3, 4, 0, 100, 0, 20, &HBB, &HE3}, 0, 9)
+                line.ReadRequest()
+                Assert.Equal(".86", program.Invoke(Function() f.Tank_volume.Text))
             End Using
         End Using
     End Sub
