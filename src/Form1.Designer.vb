@@ -1029,12 +1029,12 @@ Partial Public Class Form1
         Me.GroupBox6.Controls.Add(Me.Label13)
         Me.GroupBox6.Controls.Add(Me.Label12)
         Me.GroupBox6.Controls.Add(Me.ShapeContainer2)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
+        InitializeTanks1To3Layout()
+        InitializeTanks3To5Layout()
+        InitializeTanks5To7Layout()
+        InitializeTanks7To9Layout()
+        InitializeTanks9To10AndMenusLayout()
+        InitializeMenusAndFormLayout()
     End Sub
 
 End Class

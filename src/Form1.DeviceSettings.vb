@@ -79,7 +79,7 @@ Partial Public Class Form1
     '==========Config device 1 ===============
     '==============Config device 1 =============================
 
-    Private Sub TextBox3_TextChanged(sender As System.Object, e As System.EventArgs) Handles Tank_name.TextChanged
+    Private Sub Tank_name_TextChanged(sender As System.Object, e As System.EventArgs) Handles Tank_name.TextChanged
         ' The caption follows every keystroke, and an empty name leaves the group box with no
         ' caption.
         GB_tank.Text = Tank_name.Text 'Copy name for place hold on Groupe BOX tank 1 
@@ -90,7 +90,7 @@ Partial Public Class Form1
     ''' does not read RB_cube.Checked, so it applies the cube layout on either change. After a
     ''' switch, the size fields show whatever the last of the two shape handlers wrote.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RB_cube.CheckedChanged
+    Private Sub RB_cube_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RB_cube.CheckedChanged
         ' After either shape handler runs, the two AllowDrop flags hold opposite values, with True
         ' on the button whose handler ran.
         RB_cube.AllowDrop = True
@@ -108,7 +108,7 @@ Partial Public Class Form1
     ''' Mirror of the cube handler. It also runs on both check and uncheck, and it enables only the
     ''' radius field.
     ''' </summary>
-    Private Sub RadioButton2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RB_cylinder.CheckedChanged
+    Private Sub RB_cylinder_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RB_cylinder.CheckedChanged
         RB_cube.AllowDrop = False
         RB_cylinder.AllowDrop = True
 
@@ -122,7 +122,7 @@ Partial Public Class Form1
 
     '--- Check Box for volume capacity calculation is activate
 
-    Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ChB_volume.CheckedChanged
+    Private Sub ChB_volume_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ChB_volume.CheckedChanged
 
         ' The shape buttons and size fields are usable only while this box is checked.
         Dim cb_volume_valid As Boolean = ChB_volume.Checked 'return the _volume checkbox value
