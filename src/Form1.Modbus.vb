@@ -64,16 +64,16 @@ Partial Public Class Form1
             codeInt_MSB = arraybuffer(3)
             codeInt_LSB = arraybuffer(4)
             Select Case Tank_action
-                Case 1 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val))
-                Case 2 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val2))
-                Case 3 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val3))
-                Case 4 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val4))
-                Case 5 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val5))
-                Case 6 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val6))
-                Case 7 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val7))
-                Case 8 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val8))
-                Case 9 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val9))
-                Case 10 : command_check(CStr((codeInt_MSB * 256 + codeInt_LSB) / RES_val10))
+                Case 1 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val)
+                Case 2 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val2)
+                Case 3 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val3)
+                Case 4 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val4)
+                Case 5 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val5)
+                Case 6 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val6)
+                Case 7 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val7)
+                Case 8 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val8)
+                Case 9 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val9)
+                Case 10 : command_check((codeInt_MSB * 256 + codeInt_LSB) / RES_val10)
             End Select
         Else
             ' No reply, a short one or a bad CRC: no display changes.
